@@ -6,15 +6,23 @@ Public Class Form1
     ''' </summary>
     Dim WorldNotFound As Boolean = False
     ''' <summary>
+    ''' The pause in milliseconds after each spoken macro line. Every macro handler reads it from
+    ''' My.Settings.TalkDelay before it speaks.
+    ''' </summary>
+    Dim TalkDelay As Integer
+    ''' <summary>
     ''' Declare without Ansi or Unicode marshals String arguments as ANSI. vzdapi.dll must be found
-    ''' on the DLL search path when the first of these is called, or the call throws.
+    ''' on the DLL search path when the first of these is called, or the call throws. DapiSpeak's text
+    ''' is marked LPStr so that it is passed in only: Mono cannot copy a ByVal String back when it
+    ''' holds characters such as the preset phrases' ´ and ·.
     ''' </summary>
     Private Declare Function DapiStart Lib "vzdapi.dll" (ByVal AppName As String) As Boolean
     Private Declare Function DapiStop Lib "vzdapi.dll" () As Integer
     Private Declare Function DapiIsVZThere Lib "vzdapi.dll" () As Boolean
     Private Declare Function DapiGetText Lib "vzdapi.dll" (ByVal Buffer As String, ByVal length As Integer, _
     ByVal Timeout As Integer) As String
-    Private Declare Function DapiSpeak Lib "vzdapi.dll" (ByVal txt As String, ByVal Timeout As Integer) As Boolean
+    Private Declare Function DapiSpeak Lib "vzdapi.dll" ( _
+    <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByVal txt As String, ByVal Timeout As Integer) As Boolean
     Private Declare Function DapiESP Lib "vzdapi.dll" (ByVal Avatar As String, ByVal txt As String, _
     ByVal Timeout As Integer) As Boolean
 
@@ -741,6 +749,17 @@ Public Class Form1
             End If
             DapiSpeak(line, 5000)
             Delay(TalkDelay)
+        End While
+    End Sub
+
+    ''' <summary>
+    ''' Waits the given number of milliseconds while the window goes on handling its messages.
+    ''' </summary>
+    Private Sub Delay(ByVal Milliseconds As Integer)
+        Dim Watch As Stopwatch = Stopwatch.StartNew()
+        While Watch.ElapsedMilliseconds < Milliseconds
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
         End While
     End Sub
     'The macro speech code.

@@ -5,6 +5,14 @@
 ''' </summary>
 Public Class Form4
 
+    ''' <summary>
+    ''' Each holds the text last saved to its macro slot from this window.
+    ''' </summary>
+    Dim macro1, macro2, macro3, macro4, macro5, macro6, macro7, macro8, _
+        macro9, macro10, macro11, macro12, macro13, macro14, macro15, macro16, _
+        macro17, macro18, macro19, macro20, macro21, macro22, macro23, macro24, _
+        macro25, macro26, macro27, macro28, macro29, macro30, macro31, macro32 As String
+
     Private Sub btnMacro1_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Me.lblMacro.Text = "Macro 1"

@@ -9,7 +9,7 @@ build:
 	dotnet build tests/ExpressIt.Tests.vbproj
 
 test: build
-	$(STAND_IN) XDG_DATA_HOME=$(CURDIR)/tests/bin/settings xvfb-run -a mono $(RUNNER) \
+	$(STAND_IN) XDG_DATA_HOME=$(CURDIR)/tests/bin/settings timeout 600 xvfb-run -a mono $(RUNNER) \
 		tests/bin/Debug/net48/ExpressIt.Tests.dll -parallel none -noshadow
 
 run: build

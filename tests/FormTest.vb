@@ -3,7 +3,7 @@ Imports ExpressIt
 
 ''' <summary>
 ''' What every test of the forms starts from: the World Client stand-in running with an empty chat
-''' file, the settings at their defaults, and no window open. The forms are the program's own
+''' file, no user settings file of the tests' own yet, as at a first start, and no window open. The forms are the program's own
 ''' default instances, and message boxes and dialogs are answered with their own buttons.
 ''' </summary>
 Public MustInherit Class FormTest
@@ -17,7 +17,11 @@ Public MustInherit Class FormTest
 
     Protected Sub New()
         Environment.SetEnvironmentVariable("VZDAPI_CHAT", Chat)
-        Settings.Reset()
+        Dim Store = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)
+        For Each Saved In Directory.GetFiles(Store, "user.config", SearchOption.AllDirectories)
+            If Path.GetFileName(Path.GetDirectoryName(Saved)).StartsWith("ExpressIt.Tests_") Then File.Delete(Saved)
+        Next
+        Settings.Reload()
     End Sub
 
     Friend Shared ReadOnly Property Settings As ExpressIt.My.MySettings

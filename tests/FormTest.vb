@@ -18,7 +18,7 @@ Public MustInherit Class FormTest
     Protected Sub New()
         Environment.SetEnvironmentVariable("VZDAPI_CHAT", Chat)
         Dim Store = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)
-        For Each Saved In Directory.GetFiles(Store, "user.config", SearchOption.AllDirectories)
+        For Each Saved In If(Directory.Exists(Store), Directory.GetFiles(Store, "user.config", SearchOption.AllDirectories), {})
             If Path.GetFileName(Path.GetDirectoryName(Saved)).StartsWith("ExpressIt.Tests_") Then File.Delete(Saved)
         Next
         Settings.Reload()

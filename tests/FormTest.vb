@@ -1,5 +1,4 @@
 Imports System.Reflection
-Imports ExpressIt
 
 ''' <summary>
 ''' What every test of the forms starts from: the World Client stand-in running with an empty chat

@@ -1,5 +1,3 @@
-Imports ExpressIt
-
 ''' <summary>The main window's jobs, through its own buttons and menus.</summary>
 Public Class MainWindowTests
     Inherits FormTest

@@ -1,5 +1,3 @@
-Imports ExpressIt
-
 ''' <summary>The Button Settings and Macro Settings windows, opened from the main window's Tools menu.</summary>
 Public Class SettingsWindowTests
     Inherits FormTest

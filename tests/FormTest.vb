@@ -2,8 +2,9 @@ Imports System.Reflection
 
 ''' <summary>
 ''' What every test of the forms starts from: the World Client stand-in running with an empty chat
-''' file, no user settings file of the tests' own yet, as at a first start, and no window open. The forms are the program's own
-''' default instances, and message boxes and dialogs are answered with their own buttons.
+''' file, no user settings file of the tests' own yet, as at a first start, and no window open. The
+''' forms are the program's own default instances, and message boxes and dialogs are answered with
+''' their own buttons.
 ''' </summary>
 Public MustInherit Class FormTest
     Implements IDisposable

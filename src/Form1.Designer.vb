@@ -8,6 +8,8 @@ Partial Class Form1
         Try
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
+                'Mono leaves NotifyIcon1 out of components, so it is disposed here with the form.
+                NotifyIcon1.Dispose()
             End If
         Finally
             MyBase.Dispose(disposing)

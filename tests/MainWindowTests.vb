@@ -37,11 +37,15 @@ Public Class MainWindowTests
         Environment.SetEnvironmentVariable("VZDAPI_CHAT", Nothing)
         Settings.CustomOneName = "Unsaved"
         Answer("OK")
+        Dim Main = Forms.Form1
+        Dim TrayIconGone = False
+        AddHandler Main.NotifyIcon1.Disposed, Sub() TrayIconGone = True
 
-        Dim Main = Start()
+        Start()
 
         Assert.Equal({"World Client not found!: World Client is not running!"}, Dialogs)
-        Assert.False(Main.Visible)
+        Assert.True(Main.IsDisposed)
+        Assert.True(TrayIconGone, "The tray icon goes with the window.")
         Assert.Equal("Custom1", Main.btnCustom1.Text)
         Settings.Reload()
         Assert.Equal("Custom1", Settings.CustomOneName)
@@ -161,6 +165,8 @@ Public Class MainWindowTests
     <Fact>
     Public Sub ExitAsksFirstAndSavesThePositionEitherWay()
         Dim Main = Start()
+        Dim TrayIconGone = False
+        AddHandler Main.NotifyIcon1.Disposed, Sub() TrayIconGone = True
         Main.Location = New Point(50, 60)
         Answer("No")
 
@@ -178,6 +184,7 @@ Public Class MainWindowTests
 
         Assert.Equal(2, Dialogs.Count)
         Assert.True(Main.IsDisposed)
+        Assert.True(TrayIconGone, "The tray icon goes with the window.")
         Settings.Reload()
         Assert.Equal(New Point(70, 80), Settings.WindowPosition)
     End Sub

@@ -140,8 +140,8 @@ Public Class Form1
             'Do nothing.
         Else
             ' The position is saved before the user answers. A "No" that cancels the exit still
-            ' keeps the new position.
-            My.Settings.WindowPosition = Me.Location
+            ' keeps the new position. A minimized window saves the position it is restored to.
+            My.Settings.WindowPosition = If(Me.WindowState = FormWindowState.Minimized, Me.RestoreBounds.Location, Me.Location)
             My.Settings.Save()
             ''If WC is open save position and then create exit message.
             Dim message = "Are you sure you want to exit Express It?"

@@ -24,15 +24,15 @@ Partial Class Form3
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form3))
         Me.btnExit = New System.Windows.Forms.Button()
-        Me.lblMacro = New System.Windows.Forms.Label()
-        Me.btnCancel = New System.Windows.Forms.Button()
+        Me.lblCustomButtonName = New System.Windows.Forms.Label()
+        Me.btnClear = New System.Windows.Forms.Button()
         Me.RichTextBoxCustomButtonTalk = New System.Windows.Forms.RichTextBox()
-        Me.btnMacro5 = New System.Windows.Forms.Button()
-        Me.btnMacro6 = New System.Windows.Forms.Button()
-        Me.btnMacro4 = New System.Windows.Forms.Button()
-        Me.btnMacro2 = New System.Windows.Forms.Button()
-        Me.btnMacro3 = New System.Windows.Forms.Button()
-        Me.btnMacro1 = New System.Windows.Forms.Button()
+        Me.btnSaveCustom5 = New System.Windows.Forms.Button()
+        Me.btnSaveCustom6 = New System.Windows.Forms.Button()
+        Me.btnSaveCustom4 = New System.Windows.Forms.Button()
+        Me.btnSaveCustom2 = New System.Windows.Forms.Button()
+        Me.btnSaveCustom3 = New System.Windows.Forms.Button()
+        Me.btnSaveCustom1 = New System.Windows.Forms.Button()
         Me.RichTextBoxCustomButtonName = New System.Windows.Forms.RichTextBox()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
@@ -45,12 +45,12 @@ Partial Class Form3
         Me.btnFace6 = New System.Windows.Forms.Button()
         Me.btnFace5 = New System.Windows.Forms.Button()
         Me.btnFace2 = New System.Windows.Forms.Button()
-        Me.btnMacro11 = New System.Windows.Forms.Button()
-        Me.btnMacro12 = New System.Windows.Forms.Button()
-        Me.btnMacro10 = New System.Windows.Forms.Button()
-        Me.btnMacro8 = New System.Windows.Forms.Button()
-        Me.btnMacro9 = New System.Windows.Forms.Button()
-        Me.btnMacro7 = New System.Windows.Forms.Button()
+        Me.btnSaveCustom11 = New System.Windows.Forms.Button()
+        Me.btnSaveCustom12 = New System.Windows.Forms.Button()
+        Me.btnSaveCustom10 = New System.Windows.Forms.Button()
+        Me.btnSaveCustom8 = New System.Windows.Forms.Button()
+        Me.btnSaveCustom9 = New System.Windows.Forms.Button()
+        Me.btnSaveCustom7 = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'btnExit
@@ -62,23 +62,23 @@ Partial Class Form3
         Me.btnExit.Text = "Exit"
         Me.btnExit.UseVisualStyleBackColor = True
         '
-        'lblMacro
+        'lblCustomButtonName
         '
-        Me.lblMacro.AutoSize = True
-        Me.lblMacro.Location = New System.Drawing.Point(19, 14)
-        Me.lblMacro.Name = "lblMacro"
-        Me.lblMacro.Size = New System.Drawing.Size(168, 13)
-        Me.lblMacro.TabIndex = 52
-        Me.lblMacro.Text = "Custom Button Name (8 char max)"
+        Me.lblCustomButtonName.AutoSize = True
+        Me.lblCustomButtonName.Location = New System.Drawing.Point(19, 14)
+        Me.lblCustomButtonName.Name = "lblCustomButtonName"
+        Me.lblCustomButtonName.Size = New System.Drawing.Size(168, 13)
+        Me.lblCustomButtonName.TabIndex = 52
+        Me.lblCustomButtonName.Text = "Custom Button Name (8 char max)"
         '
-        'btnCancel
+        'btnClear
         '
-        Me.btnCancel.Location = New System.Drawing.Point(117, 226)
-        Me.btnCancel.Name = "btnCancel"
-        Me.btnCancel.Size = New System.Drawing.Size(75, 23)
-        Me.btnCancel.TabIndex = 25
-        Me.btnCancel.Text = "Clear"
-        Me.btnCancel.UseVisualStyleBackColor = True
+        Me.btnClear.Location = New System.Drawing.Point(117, 226)
+        Me.btnClear.Name = "btnClear"
+        Me.btnClear.Size = New System.Drawing.Size(75, 23)
+        Me.btnClear.TabIndex = 25
+        Me.btnClear.Text = "Clear"
+        Me.btnClear.UseVisualStyleBackColor = True
         '
         'RichTextBoxCustomButtonTalk
         '
@@ -92,59 +92,59 @@ Partial Class Form3
         Me.RichTextBoxCustomButtonTalk.Text = ""
         Me.RichTextBoxCustomButtonTalk.WordWrap = False
         '
-        'btnMacro5
+        'btnSaveCustom5
         '
-        Me.btnMacro5.Location = New System.Drawing.Point(148, 156)
-        Me.btnMacro5.Name = "btnMacro5"
-        Me.btnMacro5.Size = New System.Drawing.Size(28, 23)
-        Me.btnMacro5.TabIndex = 16
-        Me.btnMacro5.Text = "5"
-        Me.btnMacro5.UseVisualStyleBackColor = True
+        Me.btnSaveCustom5.Location = New System.Drawing.Point(148, 156)
+        Me.btnSaveCustom5.Name = "btnSaveCustom5"
+        Me.btnSaveCustom5.Size = New System.Drawing.Size(28, 23)
+        Me.btnSaveCustom5.TabIndex = 16
+        Me.btnSaveCustom5.Text = "5"
+        Me.btnSaveCustom5.UseVisualStyleBackColor = True
         '
-        'btnMacro6
+        'btnSaveCustom6
         '
-        Me.btnMacro6.Location = New System.Drawing.Point(180, 156)
-        Me.btnMacro6.Name = "btnMacro6"
-        Me.btnMacro6.Size = New System.Drawing.Size(28, 23)
-        Me.btnMacro6.TabIndex = 17
-        Me.btnMacro6.Text = "6"
-        Me.btnMacro6.UseVisualStyleBackColor = True
+        Me.btnSaveCustom6.Location = New System.Drawing.Point(180, 156)
+        Me.btnSaveCustom6.Name = "btnSaveCustom6"
+        Me.btnSaveCustom6.Size = New System.Drawing.Size(28, 23)
+        Me.btnSaveCustom6.TabIndex = 17
+        Me.btnSaveCustom6.Text = "6"
+        Me.btnSaveCustom6.UseVisualStyleBackColor = True
         '
-        'btnMacro4
+        'btnSaveCustom4
         '
-        Me.btnMacro4.Location = New System.Drawing.Point(116, 156)
-        Me.btnMacro4.Name = "btnMacro4"
-        Me.btnMacro4.Size = New System.Drawing.Size(28, 23)
-        Me.btnMacro4.TabIndex = 15
-        Me.btnMacro4.Text = "4"
-        Me.btnMacro4.UseVisualStyleBackColor = True
+        Me.btnSaveCustom4.Location = New System.Drawing.Point(116, 156)
+        Me.btnSaveCustom4.Name = "btnSaveCustom4"
+        Me.btnSaveCustom4.Size = New System.Drawing.Size(28, 23)
+        Me.btnSaveCustom4.TabIndex = 15
+        Me.btnSaveCustom4.Text = "4"
+        Me.btnSaveCustom4.UseVisualStyleBackColor = True
         '
-        'btnMacro2
+        'btnSaveCustom2
         '
-        Me.btnMacro2.Location = New System.Drawing.Point(52, 156)
-        Me.btnMacro2.Name = "btnMacro2"
-        Me.btnMacro2.Size = New System.Drawing.Size(28, 23)
-        Me.btnMacro2.TabIndex = 13
-        Me.btnMacro2.Text = "2"
-        Me.btnMacro2.UseVisualStyleBackColor = True
+        Me.btnSaveCustom2.Location = New System.Drawing.Point(52, 156)
+        Me.btnSaveCustom2.Name = "btnSaveCustom2"
+        Me.btnSaveCustom2.Size = New System.Drawing.Size(28, 23)
+        Me.btnSaveCustom2.TabIndex = 13
+        Me.btnSaveCustom2.Text = "2"
+        Me.btnSaveCustom2.UseVisualStyleBackColor = True
         '
-        'btnMacro3
+        'btnSaveCustom3
         '
-        Me.btnMacro3.Location = New System.Drawing.Point(84, 156)
-        Me.btnMacro3.Name = "btnMacro3"
-        Me.btnMacro3.Size = New System.Drawing.Size(28, 23)
-        Me.btnMacro3.TabIndex = 14
-        Me.btnMacro3.Text = "3"
-        Me.btnMacro3.UseVisualStyleBackColor = True
+        Me.btnSaveCustom3.Location = New System.Drawing.Point(84, 156)
+        Me.btnSaveCustom3.Name = "btnSaveCustom3"
+        Me.btnSaveCustom3.Size = New System.Drawing.Size(28, 23)
+        Me.btnSaveCustom3.TabIndex = 14
+        Me.btnSaveCustom3.Text = "3"
+        Me.btnSaveCustom3.UseVisualStyleBackColor = True
         '
-        'btnMacro1
+        'btnSaveCustom1
         '
-        Me.btnMacro1.Location = New System.Drawing.Point(20, 156)
-        Me.btnMacro1.Name = "btnMacro1"
-        Me.btnMacro1.Size = New System.Drawing.Size(28, 23)
-        Me.btnMacro1.TabIndex = 12
-        Me.btnMacro1.Text = "1"
-        Me.btnMacro1.UseVisualStyleBackColor = True
+        Me.btnSaveCustom1.Location = New System.Drawing.Point(20, 156)
+        Me.btnSaveCustom1.Name = "btnSaveCustom1"
+        Me.btnSaveCustom1.Size = New System.Drawing.Size(28, 23)
+        Me.btnSaveCustom1.TabIndex = 12
+        Me.btnSaveCustom1.Text = "1"
+        Me.btnSaveCustom1.UseVisualStyleBackColor = True
         '
         'RichTextBoxCustomButtonName
         '
@@ -266,71 +266,71 @@ Partial Class Form3
         Me.btnFace2.TabIndex = 3
         Me.btnFace2.UseVisualStyleBackColor = True
         '
-        'btnMacro11
+        'btnSaveCustom11
         '
-        Me.btnMacro11.Location = New System.Drawing.Point(148, 185)
-        Me.btnMacro11.Name = "btnMacro11"
-        Me.btnMacro11.Size = New System.Drawing.Size(28, 23)
-        Me.btnMacro11.TabIndex = 22
-        Me.btnMacro11.Text = "11"
-        Me.btnMacro11.UseVisualStyleBackColor = True
+        Me.btnSaveCustom11.Location = New System.Drawing.Point(148, 185)
+        Me.btnSaveCustom11.Name = "btnSaveCustom11"
+        Me.btnSaveCustom11.Size = New System.Drawing.Size(28, 23)
+        Me.btnSaveCustom11.TabIndex = 22
+        Me.btnSaveCustom11.Text = "11"
+        Me.btnSaveCustom11.UseVisualStyleBackColor = True
         '
-        'btnMacro12
+        'btnSaveCustom12
         '
-        Me.btnMacro12.Location = New System.Drawing.Point(180, 185)
-        Me.btnMacro12.Name = "btnMacro12"
-        Me.btnMacro12.Size = New System.Drawing.Size(28, 23)
-        Me.btnMacro12.TabIndex = 23
-        Me.btnMacro12.Text = "12"
-        Me.btnMacro12.UseVisualStyleBackColor = True
+        Me.btnSaveCustom12.Location = New System.Drawing.Point(180, 185)
+        Me.btnSaveCustom12.Name = "btnSaveCustom12"
+        Me.btnSaveCustom12.Size = New System.Drawing.Size(28, 23)
+        Me.btnSaveCustom12.TabIndex = 23
+        Me.btnSaveCustom12.Text = "12"
+        Me.btnSaveCustom12.UseVisualStyleBackColor = True
         '
-        'btnMacro10
+        'btnSaveCustom10
         '
-        Me.btnMacro10.Location = New System.Drawing.Point(116, 185)
-        Me.btnMacro10.Name = "btnMacro10"
-        Me.btnMacro10.Size = New System.Drawing.Size(28, 23)
-        Me.btnMacro10.TabIndex = 21
-        Me.btnMacro10.Text = "10"
-        Me.btnMacro10.UseVisualStyleBackColor = True
+        Me.btnSaveCustom10.Location = New System.Drawing.Point(116, 185)
+        Me.btnSaveCustom10.Name = "btnSaveCustom10"
+        Me.btnSaveCustom10.Size = New System.Drawing.Size(28, 23)
+        Me.btnSaveCustom10.TabIndex = 21
+        Me.btnSaveCustom10.Text = "10"
+        Me.btnSaveCustom10.UseVisualStyleBackColor = True
         '
-        'btnMacro8
+        'btnSaveCustom8
         '
-        Me.btnMacro8.Location = New System.Drawing.Point(52, 185)
-        Me.btnMacro8.Name = "btnMacro8"
-        Me.btnMacro8.Size = New System.Drawing.Size(28, 23)
-        Me.btnMacro8.TabIndex = 19
-        Me.btnMacro8.Text = "8"
-        Me.btnMacro8.UseVisualStyleBackColor = True
+        Me.btnSaveCustom8.Location = New System.Drawing.Point(52, 185)
+        Me.btnSaveCustom8.Name = "btnSaveCustom8"
+        Me.btnSaveCustom8.Size = New System.Drawing.Size(28, 23)
+        Me.btnSaveCustom8.TabIndex = 19
+        Me.btnSaveCustom8.Text = "8"
+        Me.btnSaveCustom8.UseVisualStyleBackColor = True
         '
-        'btnMacro9
+        'btnSaveCustom9
         '
-        Me.btnMacro9.Location = New System.Drawing.Point(84, 185)
-        Me.btnMacro9.Name = "btnMacro9"
-        Me.btnMacro9.Size = New System.Drawing.Size(28, 23)
-        Me.btnMacro9.TabIndex = 20
-        Me.btnMacro9.Text = "9"
-        Me.btnMacro9.UseVisualStyleBackColor = True
+        Me.btnSaveCustom9.Location = New System.Drawing.Point(84, 185)
+        Me.btnSaveCustom9.Name = "btnSaveCustom9"
+        Me.btnSaveCustom9.Size = New System.Drawing.Size(28, 23)
+        Me.btnSaveCustom9.TabIndex = 20
+        Me.btnSaveCustom9.Text = "9"
+        Me.btnSaveCustom9.UseVisualStyleBackColor = True
         '
-        'btnMacro7
+        'btnSaveCustom7
         '
-        Me.btnMacro7.Location = New System.Drawing.Point(20, 185)
-        Me.btnMacro7.Name = "btnMacro7"
-        Me.btnMacro7.Size = New System.Drawing.Size(28, 23)
-        Me.btnMacro7.TabIndex = 18
-        Me.btnMacro7.Text = "7"
-        Me.btnMacro7.UseVisualStyleBackColor = True
+        Me.btnSaveCustom7.Location = New System.Drawing.Point(20, 185)
+        Me.btnSaveCustom7.Name = "btnSaveCustom7"
+        Me.btnSaveCustom7.Size = New System.Drawing.Size(28, 23)
+        Me.btnSaveCustom7.TabIndex = 18
+        Me.btnSaveCustom7.Text = "7"
+        Me.btnSaveCustom7.UseVisualStyleBackColor = True
         '
         'Form3
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(230, 264)
-        Me.Controls.Add(Me.btnMacro11)
-        Me.Controls.Add(Me.btnMacro12)
-        Me.Controls.Add(Me.btnMacro10)
-        Me.Controls.Add(Me.btnMacro8)
-        Me.Controls.Add(Me.btnMacro9)
-        Me.Controls.Add(Me.btnMacro7)
+        Me.Controls.Add(Me.btnSaveCustom11)
+        Me.Controls.Add(Me.btnSaveCustom12)
+        Me.Controls.Add(Me.btnSaveCustom10)
+        Me.Controls.Add(Me.btnSaveCustom8)
+        Me.Controls.Add(Me.btnSaveCustom9)
+        Me.Controls.Add(Me.btnSaveCustom7)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.RichTextBoxCustomButtonName)
@@ -344,15 +344,15 @@ Partial Class Form3
         Me.Controls.Add(Me.btnFace5)
         Me.Controls.Add(Me.btnFace2)
         Me.Controls.Add(Me.btnExit)
-        Me.Controls.Add(Me.lblMacro)
-        Me.Controls.Add(Me.btnCancel)
+        Me.Controls.Add(Me.lblCustomButtonName)
+        Me.Controls.Add(Me.btnClear)
         Me.Controls.Add(Me.RichTextBoxCustomButtonTalk)
-        Me.Controls.Add(Me.btnMacro5)
-        Me.Controls.Add(Me.btnMacro6)
-        Me.Controls.Add(Me.btnMacro4)
-        Me.Controls.Add(Me.btnMacro2)
-        Me.Controls.Add(Me.btnMacro3)
-        Me.Controls.Add(Me.btnMacro1)
+        Me.Controls.Add(Me.btnSaveCustom5)
+        Me.Controls.Add(Me.btnSaveCustom6)
+        Me.Controls.Add(Me.btnSaveCustom4)
+        Me.Controls.Add(Me.btnSaveCustom2)
+        Me.Controls.Add(Me.btnSaveCustom3)
+        Me.Controls.Add(Me.btnSaveCustom1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximizeBox = False
@@ -374,22 +374,22 @@ Partial Class Form3
     Friend WithEvents btnFace5 As System.Windows.Forms.Button
     Friend WithEvents btnFace2 As System.Windows.Forms.Button
     Friend WithEvents btnExit As System.Windows.Forms.Button
-    Friend WithEvents lblMacro As System.Windows.Forms.Label
-    Friend WithEvents btnCancel As System.Windows.Forms.Button
+    Friend WithEvents lblCustomButtonName As System.Windows.Forms.Label
+    Friend WithEvents btnClear As System.Windows.Forms.Button
     Friend WithEvents RichTextBoxCustomButtonTalk As System.Windows.Forms.RichTextBox
-    Friend WithEvents btnMacro5 As System.Windows.Forms.Button
-    Friend WithEvents btnMacro6 As System.Windows.Forms.Button
-    Friend WithEvents btnMacro4 As System.Windows.Forms.Button
-    Friend WithEvents btnMacro2 As System.Windows.Forms.Button
-    Friend WithEvents btnMacro3 As System.Windows.Forms.Button
-    Friend WithEvents btnMacro1 As System.Windows.Forms.Button
+    Friend WithEvents btnSaveCustom5 As System.Windows.Forms.Button
+    Friend WithEvents btnSaveCustom6 As System.Windows.Forms.Button
+    Friend WithEvents btnSaveCustom4 As System.Windows.Forms.Button
+    Friend WithEvents btnSaveCustom2 As System.Windows.Forms.Button
+    Friend WithEvents btnSaveCustom3 As System.Windows.Forms.Button
+    Friend WithEvents btnSaveCustom1 As System.Windows.Forms.Button
     Friend WithEvents RichTextBoxCustomButtonName As System.Windows.Forms.RichTextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents btnMacro11 As System.Windows.Forms.Button
-    Friend WithEvents btnMacro12 As System.Windows.Forms.Button
-    Friend WithEvents btnMacro10 As System.Windows.Forms.Button
-    Friend WithEvents btnMacro8 As System.Windows.Forms.Button
-    Friend WithEvents btnMacro9 As System.Windows.Forms.Button
-    Friend WithEvents btnMacro7 As System.Windows.Forms.Button
+    Friend WithEvents btnSaveCustom11 As System.Windows.Forms.Button
+    Friend WithEvents btnSaveCustom12 As System.Windows.Forms.Button
+    Friend WithEvents btnSaveCustom10 As System.Windows.Forms.Button
+    Friend WithEvents btnSaveCustom8 As System.Windows.Forms.Button
+    Friend WithEvents btnSaveCustom9 As System.Windows.Forms.Button
+    Friend WithEvents btnSaveCustom7 As System.Windows.Forms.Button
 End Class

@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Settings window that writes one custom button's caption and spoken text into whichever of the
-''' twelve slots is clicked. Each slot handler ties btnMacroN to Form1.btnCustomN and to the
-''' settings with the matching number word. For example, btnMacro3 goes with btnCustom3,
+''' twelve slots is clicked. Each slot handler ties btnSaveCustomN to Form1.btnCustomN and to the
+''' settings with the matching number word. For example, btnSaveCustom3 goes with btnCustom3,
 ''' CustomThreeName and CustomThreeTalk. All twelve must stay in step.
 ''' </summary>
 Public Class Form3
@@ -11,7 +11,7 @@ Public Class Form3
     ''' button does nothing. That includes the slot buttons, so a slot cannot be saved from the
     ''' keyboard.
     ''' </summary>
-    Private Sub btnMacro1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnMacro1.MouseClick
+    Private Sub btnSaveCustom1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnSaveCustom1.MouseClick
         ' Form1 here is the project's default instance, so only that instance's button and tooltip
         ' change.
         Form1.btnCustom1.Text = RichTextBoxCustomButtonName.Text
@@ -26,7 +26,7 @@ Public Class Form3
         Form1.ToolTip1.SetToolTip(Form1.btnCustom1, My.Settings.CustomOneTalk)
     End Sub
 
-    Private Sub btnCancel_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnCancel.MouseClick
+    Private Sub btnClear_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnClear.MouseClick
         ' Assigning Nothing leaves the box empty. Only the boxes are cleared, and the saved slots
         ' keep their values.
         RichTextBoxCustomButtonName.Text = Nothing
@@ -40,7 +40,7 @@ Public Class Form3
         Me.Close()
     End Sub
 
-    Private Sub btnMacro2_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnMacro2.MouseClick
+    Private Sub btnSaveCustom2_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnSaveCustom2.MouseClick
         Form1.btnCustom2.Text = RichTextBoxCustomButtonName.Text
         My.Settings.CustomTwoName = RichTextBoxCustomButtonName.Text
         My.Settings.CustomTwoTalk = RichTextBoxCustomButtonTalk.Text
@@ -48,7 +48,7 @@ Public Class Form3
         Form1.ToolTip1.SetToolTip(Form1.btnCustom2, My.Settings.CustomTwoTalk)
     End Sub
 
-    Private Sub btnMacro3_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnMacro3.MouseClick
+    Private Sub btnSaveCustom3_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnSaveCustom3.MouseClick
         Form1.btnCustom3.Text = RichTextBoxCustomButtonName.Text
         My.Settings.CustomThreeName = RichTextBoxCustomButtonName.Text
         My.Settings.CustomThreeTalk = RichTextBoxCustomButtonTalk.Text
@@ -56,7 +56,7 @@ Public Class Form3
         Form1.ToolTip1.SetToolTip(Form1.btnCustom3, My.Settings.CustomThreeTalk)
     End Sub
 
-    Private Sub btnMacro4_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnMacro4.MouseClick
+    Private Sub btnSaveCustom4_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnSaveCustom4.MouseClick
         Form1.btnCustom4.Text = RichTextBoxCustomButtonName.Text
         My.Settings.CustomFourName = RichTextBoxCustomButtonName.Text
         My.Settings.CustomFourTalk = RichTextBoxCustomButtonTalk.Text
@@ -64,7 +64,7 @@ Public Class Form3
         Form1.ToolTip1.SetToolTip(Form1.btnCustom4, My.Settings.CustomFourTalk)
     End Sub
 
-    Private Sub btnMacro5_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnMacro5.MouseClick
+    Private Sub btnSaveCustom5_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnSaveCustom5.MouseClick
         Form1.btnCustom5.Text = RichTextBoxCustomButtonName.Text
         My.Settings.CustomFiveName = RichTextBoxCustomButtonName.Text
         My.Settings.CustomFiveTalk = RichTextBoxCustomButtonTalk.Text
@@ -72,7 +72,7 @@ Public Class Form3
         Form1.ToolTip1.SetToolTip(Form1.btnCustom5, My.Settings.CustomFiveTalk)
     End Sub
 
-    Private Sub btnMacro6_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnMacro6.MouseClick
+    Private Sub btnSaveCustom6_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnSaveCustom6.MouseClick
         Form1.btnCustom6.Text = RichTextBoxCustomButtonName.Text
         My.Settings.CustomSixName = RichTextBoxCustomButtonName.Text
         My.Settings.CustomSixTalk = RichTextBoxCustomButtonTalk.Text
@@ -120,7 +120,7 @@ Public Class Form3
         RichTextBoxCustomButtonTalk.Text = RichTextBoxCustomButtonTalk.Text + "¶"
     End Sub
 
-    Private Sub btnMacro7_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnMacro7.MouseClick
+    Private Sub btnSaveCustom7_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnSaveCustom7.MouseClick
         Form1.btnCustom7.Text = RichTextBoxCustomButtonName.Text
         My.Settings.CustomSevenName = RichTextBoxCustomButtonName.Text
         My.Settings.CustomSevenTalk = RichTextBoxCustomButtonTalk.Text
@@ -128,7 +128,7 @@ Public Class Form3
         Form1.ToolTip1.SetToolTip(Form1.btnCustom7, My.Settings.CustomSevenTalk)
     End Sub
 
-    Private Sub btnMacro8_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnMacro8.MouseClick
+    Private Sub btnSaveCustom8_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnSaveCustom8.MouseClick
         Form1.btnCustom8.Text = RichTextBoxCustomButtonName.Text
         My.Settings.CustomEightName = RichTextBoxCustomButtonName.Text
         My.Settings.CustomEightTalk = RichTextBoxCustomButtonTalk.Text
@@ -136,7 +136,7 @@ Public Class Form3
         Form1.ToolTip1.SetToolTip(Form1.btnCustom8, My.Settings.CustomEightTalk)
     End Sub
 
-    Private Sub btnMacro9_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnMacro9.MouseClick
+    Private Sub btnSaveCustom9_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnSaveCustom9.MouseClick
         Form1.btnCustom9.Text = RichTextBoxCustomButtonName.Text
         My.Settings.CustomNineName = RichTextBoxCustomButtonName.Text
         My.Settings.CustomNineTalk = RichTextBoxCustomButtonTalk.Text
@@ -144,7 +144,7 @@ Public Class Form3
         Form1.ToolTip1.SetToolTip(Form1.btnCustom9, My.Settings.CustomNineTalk)
     End Sub
 
-    Private Sub btnMacro10_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnMacro10.MouseClick
+    Private Sub btnSaveCustom10_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnSaveCustom10.MouseClick
         Form1.btnCustom10.Text = RichTextBoxCustomButtonName.Text
         My.Settings.CustomTenName = RichTextBoxCustomButtonName.Text
         My.Settings.CustomTenTalk = RichTextBoxCustomButtonTalk.Text
@@ -152,7 +152,7 @@ Public Class Form3
         Form1.ToolTip1.SetToolTip(Form1.btnCustom10, My.Settings.CustomTenTalk)
     End Sub
 
-    Private Sub btnMacro11_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnMacro11.MouseClick
+    Private Sub btnSaveCustom11_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnSaveCustom11.MouseClick
         Form1.btnCustom11.Text = RichTextBoxCustomButtonName.Text
         My.Settings.CustomElevenName = RichTextBoxCustomButtonName.Text
         My.Settings.CustomElevenTalk = RichTextBoxCustomButtonTalk.Text
@@ -160,7 +160,7 @@ Public Class Form3
         Form1.ToolTip1.SetToolTip(Form1.btnCustom11, My.Settings.CustomElevenTalk)
     End Sub
 
-    Private Sub btnMacro12_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnMacro12.MouseClick
+    Private Sub btnSaveCustom12_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnSaveCustom12.MouseClick
         Form1.btnCustom12.Text = RichTextBoxCustomButtonName.Text
         My.Settings.CustomTwelveName = RichTextBoxCustomButtonName.Text
         My.Settings.CustomTwelveTalk = RichTextBoxCustomButtonTalk.Text

@@ -12,14 +12,14 @@ Public Class SettingsWindowTests
         Editor.RichTextBoxCustomButtonTalk.Text = "Hey there"
 
         MouseClick(Editor.btnFace2)
-        MouseClick(Editor.btnMacro3)
+        MouseClick(Editor.btnSaveCustom3)
 
         Assert.Equal("Hey", Main.btnCustom3.Text)
         Assert.Equal("Hey there°", Main.ToolTip1.GetToolTip(Main.btnCustom3))
         MouseClick(Main.btnCustom3)
         Assert.Equal({"Hey there°"}, Said())
 
-        MouseClick(Editor.btnCancel)
+        MouseClick(Editor.btnClear)
 
         Assert.Equal("", Editor.RichTextBoxCustomButtonName.Text)
         Assert.Equal("", Editor.RichTextBoxCustomButtonTalk.Text)
@@ -41,7 +41,7 @@ Public Class SettingsWindowTests
         For Slot = 1 To 12
             Editor.RichTextBoxCustomButtonName.Text = "Name" & Slot
             Editor.RichTextBoxCustomButtonTalk.Text = "Talk" & Slot
-            MouseClick(Control(Editor, "btnMacro" & Slot))
+            MouseClick(Control(Editor, "btnSaveCustom" & Slot))
 
             Dim Button = Control(Main, "btnCustom" & Slot)
             Assert.Equal("Name" & Slot, Button.Text)

@@ -224,104 +224,55 @@ Public Class Form1
 
     ''Custom button text to speech routines.
     Private Sub btnCustom1_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles btnCustom1.MouseClick
-        With My.Settings
-            ' The spoken text is read from settings at click time, so it reflects the current
-            ' stored value even when the tooltip was set earlier at Load.
-            Dim Tip As String = .CustomOneTalk
-            DapiSpeak(Tip, 5000)
-            ' The value is written back in memory only. Nothing here calls Save.
-            .CustomOneTalk = Tip
-        End With
+        ' The spoken text is read from settings at click time, so it reflects the current
+        ' stored value even when the tooltip was set earlier at Load.
+        DapiSpeak(My.Settings.CustomOneTalk, 5000)
     End Sub
 
     Private Sub btnCustom2_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles btnCustom2.MouseClick
-        With My.Settings
-            ' Same pattern as btnCustom1, using CustomTwoTalk. The other custom handlers follow it
-            ' with their own setting.
-            Dim Tip As String = .CustomTwoTalk
-            DapiSpeak(Tip, 5000)
-            .CustomTwoTalk = Tip
-        End With
+        ' Same pattern as btnCustom1, using CustomTwoTalk. The other custom handlers follow it
+        ' with their own setting.
+        DapiSpeak(My.Settings.CustomTwoTalk, 5000)
     End Sub
 
     Private Sub btnCustom3_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles btnCustom3.MouseClick
-        With My.Settings
-            Dim Tip As String = .CustomThreeTalk
-            DapiSpeak(Tip, 5000)
-            .CustomThreeTalk = Tip
-        End With
+        DapiSpeak(My.Settings.CustomThreeTalk, 5000)
     End Sub
 
     Private Sub btnCustom4_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles btnCustom4.MouseClick
-        With My.Settings
-            Dim Tip As String = .CustomFourTalk
-            DapiSpeak(Tip, 5000)
-            .CustomFourTalk = Tip
-        End With
+        DapiSpeak(My.Settings.CustomFourTalk, 5000)
     End Sub
 
     Private Sub btnCustom5_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles btnCustom5.MouseClick
-        With My.Settings
-            Dim Tip As String = .CustomFiveTalk
-            DapiSpeak(Tip, 5000)
-            .CustomFiveTalk = Tip
-        End With
+        DapiSpeak(My.Settings.CustomFiveTalk, 5000)
     End Sub
 
     Private Sub btnCustom6_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles btnCustom6.MouseClick
-        With My.Settings
-            Dim Tip As String = .CustomSixTalk
-            DapiSpeak(Tip, 5000)
-            .CustomSixTalk = Tip
-        End With
+        DapiSpeak(My.Settings.CustomSixTalk, 5000)
     End Sub
 
     Private Sub btnCustom7_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles btnCustom7.MouseClick
-        With My.Settings
-            Dim Tip As String = .CustomSevenTalk
-            DapiSpeak(Tip, 5000)
-            .CustomSevenTalk = Tip
-        End With
+        DapiSpeak(My.Settings.CustomSevenTalk, 5000)
     End Sub
 
     Private Sub btnCustom8_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles btnCustom8.MouseClick
-        With My.Settings
-            Dim Tip As String = .CustomEightTalk
-            DapiSpeak(Tip, 5000)
-            .CustomEightTalk = Tip
-        End With
+        DapiSpeak(My.Settings.CustomEightTalk, 5000)
     End Sub
 
     Private Sub btnCustom9_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles btnCustom9.MouseClick
-        With My.Settings
-            Dim Tip As String = .CustomNineTalk
-            DapiSpeak(Tip, 5000)
-            .CustomNineTalk = Tip
-        End With
+        DapiSpeak(My.Settings.CustomNineTalk, 5000)
     End Sub
 
     Private Sub btnCustom10_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles btnCustom10.MouseClick
-        With My.Settings
-            Dim Tip As String = .CustomTenTalk
-            DapiSpeak(Tip, 5000)
-            .CustomTenTalk = Tip
-        End With
+        DapiSpeak(My.Settings.CustomTenTalk, 5000)
     End Sub
 
     Private Sub btnCustom11_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles btnCustom11.MouseClick
-        With My.Settings
-            Dim Tip As String = .CustomElevenTalk
-            DapiSpeak(Tip, 5000)
-            .CustomElevenTalk = Tip
-        End With
+        DapiSpeak(My.Settings.CustomElevenTalk, 5000)
     End Sub
 
     Private Sub btnCustom12_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles btnCustom12.MouseClick
-        With My.Settings
-            Dim Tip As String = .CustomTwelveTalk
-            DapiSpeak(Tip, 5000)
-            .CustomTwelveTalk = Tip
-        End With
+        DapiSpeak(My.Settings.CustomTwelveTalk, 5000)
     End Sub
 
     ''The macro speech code.

@@ -122,7 +122,7 @@ Public Class Form1
             'If WC isn't running, then tell the user.
             Dim message = "World Client is not running!"
             Dim title = "World Client not found!"
-            Dim result As DialogResult = MessageBox.Show(message, title, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            MessageBox.Show(message, title, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             ' The flag must be set before Close, because FormClosing runs during Close and uses it
             ' to skip saving the position, the exit prompt and DapiStop.
             WorldNotFound = True
@@ -172,8 +172,6 @@ Public Class Form1
             ' FormClosing.
             My.Settings.Save()
         Else
-            AlwaysOnTopToolStripMenuItem.Checked = True
-            ' After these two assignments the item ends unchecked, to match TopMost = False below.
             AlwaysOnTopToolStripMenuItem.Checked = False
             Me.TopMost = False
             My.Settings.AlwaysOnTop = "No"
